@@ -149,15 +149,22 @@ Public Class GameTests
             Raise(form.re, "OnClick")
             Assert.True(form.IsDisposed)
         End Using
-        Dim newIds As New List(Of Integer)
+        ' The new game calls mciSendString only in the form's Load, after the form and its images were made.
+        Dim game = 0
         Assert.True(PumpUntil(Function()
-                                  newIds = GameProcesses().Except(before).ToList()
-                                  Return newIds.Count > 0
-                              End Function))
-        For Each id In newIds
-            Process.GetProcessById(id).Kill()
-        Next
+                                  game = GameProcesses().Except(before).FirstOrDefault(AddressOf LoadedWinmm)
+                                  Return game <> 0
+                              End Function, 30))
+        Process.GetProcessById(game).Kill()
     End Sub
+
+    Private Shared Function LoadedWinmm(id As Integer) As Boolean
+        Try
+            Return File.ReadAllText($"/proc/{id}/maps").Contains("libwinmm.so")
+        Catch ex As IOException
+            Return False
+        End Try
+    End Function
 
     <Fact>
     Public Sub Rank_EdgesOfEachRange()
