@@ -127,17 +127,21 @@ Public Class GameTests
         End Using
     End Sub
 
+    ''' <summary>The text of /proc/(id)/(name), or "" once the process is gone.</summary>
+    Private Shared Function ProcFile(id As Integer, name As String) As String
+        Try
+            Return File.ReadAllText($"/proc/{id}/{name}")
+        Catch ex As IOException
+            Return ""
+        End Try
+    End Function
+
     ''' <summary>Process ids whose command line names kurohige.exe.</summary>
     Private Shared Function GameProcesses() As List(Of Integer)
         Dim ids As New List(Of Integer)
         For Each folder In Directory.GetDirectories("/proc")
             Dim id As Integer
-            If Integer.TryParse(Path.GetFileName(folder), id) Then
-                Try
-                    If File.ReadAllText(Path.Combine(folder, "cmdline")).Contains("kurohige.exe") Then ids.Add(id)
-                Catch ex As IOException
-                End Try
-            End If
+            If Integer.TryParse(Path.GetFileName(folder), id) AndAlso ProcFile(id, "cmdline").Contains("kurohige.exe") Then ids.Add(id)
         Next
         Return ids
     End Function
@@ -152,19 +156,11 @@ Public Class GameTests
         ' The new game calls mciSendString only in the form's Load, after the form and its images were made.
         Dim game = 0
         Assert.True(PumpUntil(Function()
-                                  game = GameProcesses().Except(before).FirstOrDefault(AddressOf LoadedWinmm)
+                                  game = GameProcesses().Except(before).FirstOrDefault(Function(id) ProcFile(id, "maps").Contains("libwinmm.so"))
                                   Return game <> 0
                               End Function, 30))
         Process.GetProcessById(game).Kill()
     End Sub
-
-    Private Shared Function LoadedWinmm(id As Integer) As Boolean
-        Try
-            Return File.ReadAllText($"/proc/{id}/maps").Contains("libwinmm.so")
-        Catch ex As IOException
-            Return False
-        End Try
-    End Function
 
     <Fact>
     Public Sub Rank_EdgesOfEachRange()
